@@ -11,12 +11,12 @@ Public Class Form1
 
     ''' <summary>
     ''' Sets dLastVrijdag to the Friday of the week chosen by datenumer and writes it to TextBox1 as
-    ''' yyyyMMdd. DayOfWeek runs from Sunday=0 to Saturday=6, so -5 gives this week's Friday. On a
+    ''' yyyyMMdd. Weekday runs from Monday=1 to Sunday=7, so -5 gives this week's Friday. On a
     ''' Wednesday, -(3-5) adds 2 days. Each further +7 moves one week back.
     ''' </summary>
     Sub load_date(datenumer As Integer)
 
-        dLastVrijdag = Now.AddDays(-(Now.DayOfWeek + datenumer))
+        dLastVrijdag = Now.AddDays(-(Weekday(Now, Microsoft.VisualBasic.FirstDayOfWeek.Monday) + datenumer))
 
         dag = Format(dLastVrijdag, "dd")
         maand = Format(dLastVrijdag, "MM")
