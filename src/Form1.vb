@@ -1,6 +1,7 @@
 Public Class Form1
     Dim WeekNumber As Integer
     Dim tempweek As Integer
+    Dim startweek As Integer
     Dim dLastVrijdag As Date
     Dim dag As String
     Dim dagnaam As String
@@ -42,9 +43,8 @@ Public Class Form1
         tempweek = WeekNumber
 
 
-        ' Format uses the current culture, so the cases below match only when it gives Dutch day
-        ' names.
-        dagnaam = Format(Now, "dddd")
+        ' The day name is taken in Dutch whatever the current culture, so that the cases below match.
+        dagnaam = Now.ToString("dddd", New Globalization.CultureInfo("nl-NL"))
 
         ' From Monday to Thursday the coming Friday has not happened yet, so the form starts one
         ' week earlier.
@@ -66,6 +66,7 @@ Public Class Form1
                 weeknummer()
                 Exit Select
         End Select
+        startweek = tempweek
     End Sub
 
     ''' <summary>
@@ -182,9 +183,9 @@ Public Class Form1
             Label5.Text = tempweek
         End If
 
-        ' Forward (Button7) is disabled at the current week, and back (Button2) is disabled four
-        ' weeks earlier.
-        If tempweek = WeekNumber Then
+        ' Forward (Button7) is disabled at the week the form started on, and back (Button2) four
+        ' weeks before the current week, wrapped below week 1 like the label.
+        If tempweek = startweek Then
             Button7.Enabled = False
 
         Else
@@ -192,7 +193,7 @@ Public Class Form1
             Button7.Enabled = True
         End If
 
-        If tempweek = (WeekNumber - 4) Then
+        If tempweek = If(WeekNumber > 4, WeekNumber - 4, WeekNumber + 48) Then
             Button2.Enabled = False
         Else
             Button2.Enabled = True
@@ -215,7 +216,7 @@ Public Class Form1
             Label5.Text = tempweek
         End If
 
-        If tempweek = WeekNumber Then
+        If tempweek = startweek Then
             Button7.Enabled = False
         Else
 
@@ -223,7 +224,7 @@ Public Class Form1
 
         End If
 
-        If tempweek = (WeekNumber - 4) Then
+        If tempweek = If(WeekNumber > 4, WeekNumber - 4, WeekNumber + 48) Then
             Button2.Enabled = False
         Else
             Button2.Enabled = True

@@ -20,7 +20,6 @@ Public Class Form1Tests
     End Sub
 
     Private Shared Function Open() As Form1
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("nl-NL")
         Dim form As New Form1
         form.Show()
         Return form
@@ -62,18 +61,18 @@ Public Class Form1Tests
             Assert.Equal(Shown(0), form.Controls("Label5").Text)
             Assert.Equal(vrijdag.ToString("yyyyMMdd"), form.Controls("TextBox1").Text)
 
-            ' In January the week label wraps below week 1 and the four-week limit is never met.
+            ' Back stops four weeks before the current week, in January too, where the label wraps;
+            ' forward stops at the week the window opened on, whose Friday has aired.
             For i = 1 To 4
                 If back.Enabled Then back.PerformClick()
             Next
-            If week > 4 Then
-                Assert.Equal((week - 4).ToString(), form.Controls("Label5").Text)
-                Assert.False(back.Enabled)
-            End If
+            Assert.Equal(Shown(4 - weeksBack), form.Controls("Label5").Text)
+            Assert.False(back.Enabled)
             For i = 1 To 6
                 If forward.Enabled Then forward.PerformClick()
             Next
-            Assert.Equal(week.ToString(), form.Controls("Label5").Text)
+            Assert.Equal(Shown(0), form.Controls("Label5").Text)
+            Assert.Equal(vrijdag.ToString("yyyyMMdd"), form.Controls("TextBox1").Text)
             Assert.False(forward.Enabled)
             Assert.True(back.Enabled)
         End Using
