@@ -29,9 +29,7 @@ Public Class Form1
 
     Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
-        ' This must match the starting value of datecalc, because weeknummer and the week buttons
-        ' shift datecalc from -5.
-        load_date(-5)
+        load_date(datecalc)
 
         WeekNumber = DatePart(DateInterval.WeekOfYear, Date.Today, Microsoft.VisualBasic.FirstDayOfWeek.Monday, Microsoft.VisualBasic.FirstWeekOfYear.FirstFourDays)
         ' Get the week of the year
